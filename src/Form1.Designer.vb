@@ -154,6 +154,7 @@ Partial Class Form1
         Me.UrlTextBox.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UrlTextBox.Name = "UrlTextBox"
         Me.UrlTextBox.Size = New System.Drawing.Size(350, 29)
+        Me.UrlTextBox.TextBox.MinimumSize = New System.Drawing.Size(350, 29)
         '
         'ToolStripSeparator2
         '
@@ -167,6 +168,7 @@ Partial Class Form1
         Me.UrlSearchBox.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UrlSearchBox.Name = "UrlSearchBox"
         Me.UrlSearchBox.Size = New System.Drawing.Size(175, 29)
+        Me.UrlSearchBox.TextBox.MinimumSize = New System.Drawing.Size(175, 29)
         '
         'ToolStripSeparator3
         '
