@@ -341,6 +341,7 @@ Partial Class Form1
         Me.BackgroundImage = My.Resources.Resources._88_31_2
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(945, 413)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Controls.Add(Me.WebBrowser1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.DoubleBuffered = True
