@@ -69,8 +69,8 @@ Partial Class Form1
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.CheckFileExists = True
-        Me.SaveFileDialog1.DefaultExt = "C:\"
+        Me.SaveFileDialog1.CheckFileExists = False
+        Me.SaveFileDialog1.DefaultExt = "html"
         Me.SaveFileDialog1.Filter = "html files(*.html)|*.html"
         Me.SaveFileDialog1.InitialDirectory = "C:\"
         Me.SaveFileDialog1.RestoreDirectory = True

@@ -15,12 +15,13 @@ Public Class MenuTests
         Assert.Contains(calls, Function(c) c.StartsWith("Reload "))
     End Sub
 
-    ' The dialog is modal, so the test gives it a file name and raises its FileOk as a confirmed
-    ' choice does.
+    ' The dialog is modal, so the test gives it a new file name, which the dialog must accept, and
+    ' raises its FileOk as a confirmed choice does.
     <Fact>
     Public Sub SaveAsWritesThePageToTheChosenFile()
-        Dim file = IO.Path.GetTempFileName()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".html")
         Try
+            Assert.False(form.SaveFileDialog1.CheckFileExists)
             form.SaveFileDialog1.FileName = file
             GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).
                 Invoke(form.SaveFileDialog1, {New ComponentModel.CancelEventArgs()})

@@ -43,17 +43,17 @@ Public Class ToolbarTests
 
     <Fact>
     Public Sub SearchBoxClickSendsItsTextToTheSearchSite()
-        form.UrlSearchBox.Text = "cats"
+        form.UrlSearchBox.Text = "c# tutorial"
         form.UrlSearchBox.PerformClick()
-        Assert.Equal({"http://www.google.com/cats"}, Sent())
+        Assert.Equal({"http://www.google.com/search?q=c%23%20tutorial"}, Sent())
     End Sub
 
     <Fact>
     Public Sub SearchButtonSendsTheSearchTextAndKeepsIt()
-        form.UrlSearchBox.Text = "cats"
+        form.UrlSearchBox.Text = "c# tutorial"
         form.search.PerformClick()
-        Assert.Equal({"http://www.google.co.in/cats"}, Sent())
-        Assert.Equal("cats", form.UrlSearchBox.Text)
+        Assert.Equal({"http://www.google.co.in/search?q=c%23%20tutorial"}, Sent())
+        Assert.Equal("c# tutorial", form.UrlSearchBox.Text)
     End Sub
 
     <Fact>
